@@ -1,7 +1,7 @@
 Public Class clsCommission
     'Broker commission rates are $2.95 on orders under $999, $9.95 for orders from $999 to under $4999
     'and $14.95 for orders of $4999 or more
-    Public Shared Function calculateCommission(ByVal dblUSAmount As Integer) As Double
+    Public Shared Function calculateCommission(ByVal dblUSAmount As Double) As Double
         'Calculate The Commission 
         If dblUSAmount < 999 Then
             ' Any amount below 999, negatives included, pays $2.95.

@@ -24,6 +24,8 @@ Partial Class frmXchangeRates
         Me.txtAmount = New System.Windows.Forms.TextBox
         Me.Label2 = New System.Windows.Forms.Label
         Me.Label3 = New System.Windows.Forms.Label
+        Me.cboCurrency = New System.Windows.Forms.ComboBox
+        Me.lblResult = New System.Windows.Forms.Label
         Me.SuspendLayout()
         '
         'btnConvert
@@ -74,11 +76,31 @@ Partial Class frmXchangeRates
         Me.Label3.TabIndex = 4
         Me.Label3.Text = "and I want to convert it to"
         '
+        'cboCurrency
+        '
+        Me.cboCurrency.FormattingEnabled = True
+        Me.cboCurrency.Items.AddRange(New Object() {"EUR", "YEN"})
+        Me.cboCurrency.Location = New System.Drawing.Point(161, 120)
+        Me.cboCurrency.Margin = New System.Windows.Forms.Padding(2)
+        Me.cboCurrency.Name = "cboCurrency"
+        Me.cboCurrency.Size = New System.Drawing.Size(64, 21)
+        Me.cboCurrency.TabIndex = 5
+        '
+        'lblResult
+        '
+        Me.lblResult.Location = New System.Drawing.Point(29, 195)
+        Me.lblResult.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.lblResult.Name = "lblResult"
+        Me.lblResult.Size = New System.Drawing.Size(440, 60)
+        Me.lblResult.TabIndex = 6
+        '
         'frmXchangeRates
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(496, 275)
+        Me.Controls.Add(Me.lblResult)
+        Me.Controls.Add(Me.cboCurrency)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.txtAmount)
@@ -96,5 +118,7 @@ Partial Class frmXchangeRates
     Friend WithEvents txtAmount As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents cboCurrency As System.Windows.Forms.ComboBox
+    Friend WithEvents lblResult As System.Windows.Forms.Label
 
 End Class
