@@ -10,7 +10,7 @@ Public Class ConvertTests
             frm.cboCurrency.Text = strCurrencyType
             frm.btnConvert.PerformClick()
             Dim strResult As String = frm.lblResult.Text
-            ' A failed conversion right after a good one leaves no old result on show.
+            ' An empty amount then replaces whatever the label showed with its message.
             frm.txtAmount.Text = ""
             frm.btnConvert.PerformClick()
             Assert.Equal("Please enter the amount in US dollars.", frm.lblResult.Text)
